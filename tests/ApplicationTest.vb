@@ -1,14 +1,15 @@
 Public Class ApplicationTest
 
-    Private Shared Function CallProtected(ByVal name As String) As Object
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-        Return GetType(My.MyApplication).GetMethod(name, flags).Invoke(My.Application, Nothing)
-    End Function
+    Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    Private Shared Sub CallProtected(ByVal name As String)
+        GetType(My.MyApplication).GetMethod(name, Hidden).Invoke(My.Application, Nothing)
+    End Sub
 
     <Fact>
     Public Sub MainFormShowsTheSixPictures()
         CallProtected("OnCreateMainForm")
-        Dim form = CType(GetType(My.MyApplication).GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(My.Application), Form1)
+        Dim form = CType(GetType(My.MyApplication).GetProperty("MainForm", Hidden).GetValue(My.Application), Form1)
         form.Show()
         Dim shown = form.FlowLayoutPanel1.Controls.Cast(Of PictureBox)().Select(Function(box) box.Image.Size)
         Dim pictures = {My.Resources.ki, My.Resources.kago1, My.Resources.ap1, My.Resources.ap2, My.Resources.ap11, My.Resources.bom}
